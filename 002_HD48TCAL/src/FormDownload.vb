@@ -16,7 +16,7 @@ Public Class FormDownload
 
     Public Function VerificaAggiornamentoSW() As Boolean
 
-        RemotePath = "http://www.mirilia.com/agg_software/HD4817CAL/"
+        RemotePath = File.ReadAllText(Variabili.DirectoryIni & "UpdatePath.txt").Trim
         UpdateFileName = "MyUpdate.dat"
 
         If UpdateFiles(RemotePath) = True Then

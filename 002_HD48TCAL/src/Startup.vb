@@ -89,6 +89,10 @@ Module Startup
             IO.File.WriteAllText(Variabili.DirectoryIni & "License_ENG.txt", "", System.Text.Encoding.ASCII)
         End If
 
+        If Not IO.File.Exists(Variabili.DirectoryIni & "UpdatePath.txt") Then
+            IO.File.WriteAllText(Variabili.DirectoryIni & "UpdatePath.txt", "http://www.mirilia.com/agg_software/HD4817CAL/", System.Text.Encoding.ASCII)
+        End If
+
         If Not IO.File.Exists(Variabili.DirectoryIni & "LastCOM.txt") Then
             IO.File.WriteAllText(Variabili.DirectoryIni & "LastCOM.txt", "COM1;" & Variabili.HIGH_BAUDRATE.ToString & System.Environment.NewLine, System.Text.Encoding.ASCII)
         End If

@@ -126,7 +126,7 @@ Public Class Zip
     'esegue la funzione di compressione
     Private Sub AddFolder2Zip(ByVal zip As ICSharpCode.SharpZipLib.Zip.ZipOutputStream, ByVal di As System.IO.DirectoryInfo, ByVal internalzippath As String)
 
-        Dim CRC As New ICSharpCode.SharpZipLib.Checksums.Crc32
+        Dim CRC As New ICSharpCode.SharpZipLib.Checksum.Crc32
         Dim ZE As New ICSharpCode.SharpZipLib.Zip.ZipEntry(internalzippath & di.Name & "/")
         ' The CRC of no data is 0, and a directory entry carries no data.
         ZE.Crc = CRC.Value
@@ -152,7 +152,7 @@ Public Class Zip
     Private Sub AddFile2Zip(ByVal zip As ICSharpCode.SharpZipLib.Zip.ZipOutputStream, ByVal fi As IO.FileInfo, ByVal internalzippath As String)
 
         Dim contents() As Byte
-        Dim CRC As New ICSharpCode.SharpZipLib.Checksums.Crc32
+        Dim CRC As New ICSharpCode.SharpZipLib.Checksum.Crc32
         Dim ZE As ICSharpCode.SharpZipLib.Zip.ZipEntry
 
         'Istanzio lo stream di file che leggerà poi i dati da zippare
