@@ -751,6 +751,97 @@ Partial Public Class FormSetup
         FormModbus.ListBox_SerCmd.Items.Add("O2" & " " & data_ora())
 
     End Sub
+    Private Sub button55_Click(sender As Object, e As EventArgs) Handles button55.Click
+        label35.BackColor = Color.Red
+        button55.Enabled = False
+
+
+        FormModbus.ListBox_SerCmd.Items.Add("CAL START")
+
+        FormModbus.ListBox_SerCmd.Items.Add("O3" & " " & data_ora())
+
+    End Sub
+    Private Sub button56_Click(sender As Object, e As EventArgs) Handles button56.Click
+        label36.BackColor = Color.Red
+        button56.Enabled = False
+
+
+        FormModbus.ListBox_SerCmd.Items.Add("CAL START")
+
+        FormModbus.ListBox_SerCmd.Items.Add("O4" & " " & data_ora())
+
+    End Sub
+    Private Sub button83_Click(sender As Object, e As EventArgs) Handles button83.Click
+        label84.BackColor = Color.Red
+        button83.Enabled = False
+
+
+        FormModbus.ListBox_SerCmd.Items.Add("CAL START")
+
+        FormModbus.ListBox_SerCmd.Items.Add("O5" & " " & data_ora())
+
+    End Sub
+    Private Sub button82_Click(sender As Object, e As EventArgs) Handles button82.Click
+        label87.BackColor = Color.Red
+        button82.Enabled = False
+
+
+        FormModbus.ListBox_SerCmd.Items.Add("CAL START")
+
+        FormModbus.ListBox_SerCmd.Items.Add("O6" & " " & data_ora())
+
+    End Sub
+    Private Sub button84_Click(sender As Object, e As EventArgs) Handles button84.Click
+        label89.BackColor = Color.Red
+        button84.Enabled = False
+
+
+        FormModbus.ListBox_SerCmd.Items.Add("CAL START")
+
+        FormModbus.ListBox_SerCmd.Items.Add("O7" & " " & data_ora())
+
+    End Sub
+    ''' <summary>
+    ''' Shows each calibration status label green where its statoCalibrazione flag is set and red
+    ''' where it is not.
+    ''' </summary>
+    Private Sub TabControl1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged
+        If statoCalibrazione.cal100ohm Then
+            Label27.BackColor = Color.Green
+        Else
+            Label27.BackColor = Color.Red
+        End If
+        If statoCalibrazione.cal138_51ohm Then
+            Label19.BackColor = Color.Green
+        Else
+            Label19.BackColor = Color.Red
+        End If
+        If statoCalibrazione.calRH_75 Then
+            label35.BackColor = Color.Green
+        Else
+            label35.BackColor = Color.Red
+        End If
+        If statoCalibrazione.calRH_33 Then
+            label36.BackColor = Color.Green
+        Else
+            label36.BackColor = Color.Red
+        End If
+        If statoCalibrazione.calNTC_m30 Then
+            label84.BackColor = Color.Green
+        Else
+            label84.BackColor = Color.Red
+        End If
+        If statoCalibrazione.calNTC_0 Then
+            label87.BackColor = Color.Green
+        Else
+            label87.BackColor = Color.Red
+        End If
+        If statoCalibrazione.calNTC_80 Then
+            label89.BackColor = Color.Green
+        Else
+            label89.BackColor = Color.Red
+        End If
+    End Sub
 
 
 
