@@ -106,6 +106,11 @@ Public Class Zip
                 objZipInputStream.Close()
                 Throw New IO.IOException("Zip entry is outside the destination folder: " & ze.Name)
             End If
+            ' A folder entry, such as "Monitor/", comes before its files and makes their folder.
+            If ze.IsDirectory Then
+                IO.Directory.CreateDirectory(filename)
+                Continue For
+            End If
             Dim objFS As IO.FileStream = IO.File.OpenWrite(filename)
             Dim objbyte As Byte
             ' Copies exactly the entry's uncompressed size, one byte at a time.
