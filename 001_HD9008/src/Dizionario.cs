@@ -25,13 +25,14 @@ namespace HD9008
             // the last matching line wins, e.g. a value containing both "ITA" and "BRA" ends as
             // "BRA". Contains is case-sensitive, so "eng" matches nothing and is left unchanged. A
             // null Language throws here.
-            if (HD9008.Globals.Language.Contains("ITA")) { HD9008.Globals.Language = "ITA"; }
-            if (HD9008.Globals.Language.Contains("ENG")) { HD9008.Globals.Language = "ENG"; }
-            if (HD9008.Globals.Language.Contains("TED")) { HD9008.Globals.Language = "TED"; }
-            if (HD9008.Globals.Language.Contains("SPA")) { HD9008.Globals.Language = "SPA"; }
-            if (HD9008.Globals.Language.Contains("FRA")) { HD9008.Globals.Language = "FRA"; }
-            if (HD9008.Globals.Language.Contains("POR")) { HD9008.Globals.Language = "POR"; }
-            if (HD9008.Globals.Language.Contains("BRA")) { HD9008.Globals.Language = "BRA"; }
+            string lingua = HD9008.Globals.Language;
+            if (lingua.Contains("ITA")) { HD9008.Globals.Language = "ITA"; }
+            if (lingua.Contains("ENG")) { HD9008.Globals.Language = "ENG"; }
+            if (lingua.Contains("TED")) { HD9008.Globals.Language = "TED"; }
+            if (lingua.Contains("SPA")) { HD9008.Globals.Language = "SPA"; }
+            if (lingua.Contains("FRA")) { HD9008.Globals.Language = "FRA"; }
+            if (lingua.Contains("POR")) { HD9008.Globals.Language = "POR"; }
+            if (lingua.Contains("BRA")) { HD9008.Globals.Language = "BRA"; }
 
             // Any code not listed below falls through without a default, leaving every slot as it
             // was, so texts from a previous call or the initial array contents stay on screen.
