@@ -701,6 +701,10 @@ Partial Public Class FormSetup
             If fg_leggiSetup = False Then
                 fg_let = True
                 loadValue()
+                ' The read is over: the shown values are the transmitter's, not edits.
+                Reset_BackColor()
+                Button1.Enabled = True
+                Me.Cursor = Cursors.Default
             End If
         End If
 
