@@ -810,41 +810,13 @@ Partial Public Class FormSetup
     ''' where it is not.
     ''' </summary>
     Private Sub TabControl1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged
-        If statoCalibrazione.cal100ohm Then
-            Label27.BackColor = Color.Green
-        Else
-            Label27.BackColor = Color.Red
-        End If
-        If statoCalibrazione.cal138_51ohm Then
-            Label19.BackColor = Color.Green
-        Else
-            Label19.BackColor = Color.Red
-        End If
-        If statoCalibrazione.calRH_75 Then
-            label35.BackColor = Color.Green
-        Else
-            label35.BackColor = Color.Red
-        End If
-        If statoCalibrazione.calRH_33 Then
-            label36.BackColor = Color.Green
-        Else
-            label36.BackColor = Color.Red
-        End If
-        If statoCalibrazione.calNTC_m30 Then
-            label84.BackColor = Color.Green
-        Else
-            label84.BackColor = Color.Red
-        End If
-        If statoCalibrazione.calNTC_0 Then
-            label87.BackColor = Color.Green
-        Else
-            label87.BackColor = Color.Red
-        End If
-        If statoCalibrazione.calNTC_80 Then
-            label89.BackColor = Color.Green
-        Else
-            label89.BackColor = Color.Red
-        End If
+        Label27.BackColor = If(statoCalibrazione.cal100ohm, Color.Green, Color.Red)
+        Label19.BackColor = If(statoCalibrazione.cal138_51ohm, Color.Green, Color.Red)
+        label35.BackColor = If(statoCalibrazione.calRH_75, Color.Green, Color.Red)
+        label36.BackColor = If(statoCalibrazione.calRH_33, Color.Green, Color.Red)
+        label84.BackColor = If(statoCalibrazione.calNTC_m30, Color.Green, Color.Red)
+        label87.BackColor = If(statoCalibrazione.calNTC_0, Color.Green, Color.Red)
+        label89.BackColor = If(statoCalibrazione.calNTC_80, Color.Green, Color.Red)
     End Sub
 
 
