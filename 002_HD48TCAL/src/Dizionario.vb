@@ -68,6 +68,8 @@ Module Dizionario
                 StringaTesto(31) = "SELEZIONARE IL MODELLO"
 
 
+                StringaTesto(586) = "Errore nella lettura del file"
+                StringaTesto(587) = "Errore"
                 StringaTesto(916) = "Uscita"
 
 
@@ -157,6 +159,7 @@ Module Dizionario
                 StringaTesto(1543) = "Leggere"
                 StringaTesto(1544) = "Aprire"
                 StringaTesto(1545) = "Salvare"
+                StringaTesto(1546) = "File di configurazione"
                 StringaTesto(1548) = "Impostazioni strumento"
                 StringaTesto(1559) = "Alcuni parametri sono stati modificati. Vuoi salvare la configurazione?"
                 StringaTesto(1560) = "Caricare i valori di setup da un file"
@@ -228,6 +231,8 @@ Module Dizionario
                 StringaTesto(30) = "Would you like to continue?"
                 StringaTesto(31) = "SELECT MODEL"
 
+                StringaTesto(586) = "Error reading the file"
+                StringaTesto(587) = "Error"
                 StringaTesto(916) = "Exit"
 
                 StringaTesto(1113) = "Error of auto update program"
@@ -305,6 +310,7 @@ Module Dizionario
                 StringaTesto(1543) = "Read"
                 StringaTesto(1544) = "Open"
                 StringaTesto(1545) = "Save"
+                StringaTesto(1546) = "Configuration file"
                 StringaTesto(1548) = "Instrument settings"
                 StringaTesto(1559) = "Some parameters have been changed. Would you like to save the configuration?"
                 StringaTesto(1560) = "Load the setup values from a file"
@@ -364,6 +370,8 @@ Module Dizionario
                 StringaTesto(30) = "Vuoi proseguire?"
                 StringaTesto(31) = "SELECT MODEL"
 
+                StringaTesto(586) = "Error reading the file"
+                StringaTesto(587) = "Error"
                 StringaTesto(916) = "Exit"
 
                 StringaTesto(1131) = "Fw:"
@@ -418,6 +426,7 @@ Module Dizionario
                 StringaTesto(1543) = "Read"
                 StringaTesto(1544) = "Open"
                 StringaTesto(1545) = "Save"
+                StringaTesto(1546) = "Configuration file"
                 StringaTesto(1548) = "Instrument settings"
                 StringaTesto(1559) = "Some parameters have been changed. Would you like to save the configuration?"
                 StringaTesto(1560) = "Load the setup values from a file"
@@ -475,6 +484,8 @@ Module Dizionario
                 StringaTesto(30) = "¿Desea continuar?"
                 StringaTesto(31) = "SELECCIONE EL MODELO"
 
+                StringaTesto(586) = "Error al leer el archivo"
+                StringaTesto(587) = "Error"
                 StringaTesto(916) = "Salida"
 
                 StringaTesto(1113) = "Error de actualización automática del programa"
@@ -552,6 +563,7 @@ Module Dizionario
                 StringaTesto(1543) = "Leer"
                 StringaTesto(1544) = "Abrir"
                 StringaTesto(1545) = "Guardar"
+                StringaTesto(1546) = "Archivo de configuración"
                 StringaTesto(1548) = "Configuraciones instrumento"
                 StringaTesto(1559) = "Algunos parámetros se han modificado. ¿Quieres guardar la configuración?"
                 StringaTesto(1560) = "Cargar los valores de configuración de un archivo"
@@ -610,6 +622,8 @@ Module Dizionario
                 StringaTesto(30) = "Voulez-vous continuer?"
                 StringaTesto(31) = "CHOISIR LE MODÈLE"
 
+                StringaTesto(586) = "Erreur de lecture du fichier"
+                StringaTesto(587) = "Erreur"
                 StringaTesto(916) = "Sortie"
 
                 StringaTesto(1113) = "Erreur de mise à jour automatique du programme"
@@ -687,6 +701,7 @@ Module Dizionario
                 StringaTesto(1543) = "Lire"
                 StringaTesto(1544) = "Ouvrir"
                 StringaTesto(1545) = "Sauver"
+                StringaTesto(1546) = "Fichier de configuration"
                 StringaTesto(1548) = "Programmations instrument"
                 StringaTesto(1559) = "Quelques paramètres ont été modifiés. Voulez-vous sauver la configuration?"
                 StringaTesto(1560) = "Télécharger les valeurs de setup d'un fichier"
