@@ -825,6 +825,7 @@ namespace HD9008
             if (dataGridView1.Rows.Count == dataGridView2.Rows.Count && dataGridView1.Rows.Count > 1)
             {                                
                 ConfrontaLista();
+                dataGridView1.Invalidate();
             }
         }
 

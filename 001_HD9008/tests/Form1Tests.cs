@@ -189,8 +189,14 @@ namespace HD9008.Tests
             Assert.All(g1.Rows.Cast<DataGridViewRow>(), r => Assert.True(r.Cells[0].Style.ForeColor.IsEmpty));
 
             g2.Rows.Add("30");
+            f.Show();
+            Campo<TabControl>(f, "tabControl1").SelectedIndex = 3;
+            var ridisegnata = false;
+            g1.Invalidated += delegate { ridisegnata = true; };
             Premi(f, "toolStripButton5_Click_1");
+            Assert.True(ridisegnata);
             Assert.Equal(new[] { "Black", "Red", "Black" }, g1.Rows.Cast<DataGridViewRow>().Take(3).Select(r => r.Cells[0].Style.ForeColor.Name));
+            f.Close();
         }
 
         [Fact]
