@@ -374,6 +374,10 @@ Module Dizionario
                 StringaTesto(587) = "Error"
                 StringaTesto(916) = "Exit"
 
+                StringaTesto(1113) = "Error of auto update program"
+                StringaTesto(1114) = "New version of "
+                StringaTesto(1115) = ". Want to upgrade?"
+
                 StringaTesto(1131) = "Fw:"
 
                 StringaTesto(1145) = "Abort"
@@ -398,6 +402,24 @@ Module Dizionario
                 StringaTesto(1182) = "Parity:"
                 StringaTesto(1183) = "Stop Bit:"
                 StringaTesto(1184) = "Flow Control:"
+
+                StringaTesto(1198) = "Software update..."
+                StringaTesto(1199) = "Cancel the download?"
+                StringaTesto(1200) = "An error occurred while downloading the file. Possibe causes:"
+                StringaTesto(1201) = "1) File doesn't exist"
+                StringaTesto(1202) = "2) Remote server error"
+                StringaTesto(1203) = "Error"
+                StringaTesto(1204) = "Please insert valid URL for download"
+                StringaTesto(1205) = "Warning"
+                StringaTesto(1206) = "Successfully downloaded"
+                StringaTesto(1207) = "File size: "
+                StringaTesto(1208) = "Download speed: "
+                StringaTesto(1209) = "Downloaded "
+                StringaTesto(1210) = "Speed: calculating..."
+                StringaTesto(1211) = "Speed: "
+                StringaTesto(1212) = "Cancelled"
+                StringaTesto(1213) = "Download aborted"
+                StringaTesto(1214) = "Aborted"
 
                 StringaTesto(1272) = "No serial ports"
                 StringaTesto(1438) = "Can't open the selected serial port"
@@ -448,6 +470,9 @@ Module Dizionario
                 StringaTesto(1574) = "Cal. 75% RH @ t=20°C"
                 StringaTesto(1575) = "Cal. 33% RH @ t=20°C"
                 StringaTesto(1576) = "Relative humidity Calibration"
+
+                StringaTesto(1577) = "HD48... ANALOG"
+                StringaTesto(1578) = "HD48S... MODBUS"
 
 
             Case "SPA"

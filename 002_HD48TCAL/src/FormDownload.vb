@@ -78,7 +78,7 @@ Public Class FormDownload
                            ByVal percent As Integer, ByVal speed As Double)
 
         Label3.Text = Dizionario.StringaTesto(1207) & Math.Round((length / 1024), 2) & " KB"
-        Label4.Text = Dizionario.StringaTesto(1209) & Math.Round((position / 1024), 2) & " KB of " & Math.Round((length / 1024), 2) & "KB (" & ProgressBar1.Value & "%)"
+        Label4.Text = Dizionario.StringaTesto(1209) & Math.Round((position / 1024), 2) & " KB of " & Math.Round((length / 1024), 2) & "KB (" & percent & "%)"
 
         If speed = -1 Then
             Label2.Text = Dizionario.StringaTesto(1210)
@@ -143,39 +143,42 @@ Public Class FormDownload
 
         fs = New FileStream(whereToSave, FileMode.Create)
 
-        Do While True
-            If BackgroundWorker1.CancellationPending Then Exit Do
+        ' The file and the response are closed also when the download fails midway.
+        Try
+            Do While True
+                If BackgroundWorker1.CancellationPending Then Exit Do
 
-            ms.Start()
+                ms.Start()
 
-            Dim bytes As Byte() = New Byte(4095) {}
-            bytesReceived = response.GetResponseStream().Read(bytes, 0, 4096)
-            bytesCompleted += bytesReceived
-            percentComplete = bytesCompleted * 100 / totalBytes
+                Dim bytes As Byte() = New Byte(4095) {}
+                bytesReceived = response.GetResponseStream().Read(bytes, 0, 4096)
+                bytesCompleted += bytesReceived
+                If totalBytes > 0 Then percentComplete = CLng(bytesCompleted) * 100 / totalBytes
 
-            Me.Invoke(c, New Object() {totalBytes, bytesCompleted, percentComplete, speed})
+                Me.Invoke(c, New Object() {totalBytes, bytesCompleted, percentComplete, speed})
 
-            If bytesReceived = 0 Then Exit Do
+                If bytesReceived = 0 Then Exit Do
 
-            fs.Write(bytes, 0, bytesReceived)
+                fs.Write(bytes, 0, bytesReceived)
 
-            ms.Stop()
+                ms.Stop()
 
-            chunkCount += 1
+                chunkCount += 1
 
-            If chunkCount >= 5 Then
+                If chunkCount >= 5 Then
 
-                speed = 20480 / (ms.ElapsedMilliseconds / 1000)
+                    speed = 20480 / (ms.ElapsedMilliseconds / 1000)
 
-                ms.Reset()
+                    ms.Reset()
 
-                chunkCount = 0
+                    chunkCount = 0
 
-            End If
-        Loop
-
-        response.GetResponseStream().Close()
-        fs.Close()
+                End If
+            Loop
+        Finally
+            response.GetResponseStream().Close()
+            fs.Close()
+        End Try
 
         If BackgroundWorker1.CancellationPending Then
             File.Delete(whereToSave)
@@ -337,6 +340,8 @@ Public Class FormDownload
                         Dim Sostituisci As Boolean = False
                         Dim FileTemp As String = Application.StartupPath & "\Update\" & Now.TimeOfDay.TotalMilliseconds
                         Dim FileReplace As String = Application.StartupPath & "\Update\" & NewInfo(0).Trim
+                        ' A name that leads out of the Update folder, such as "..\x.exe", is an update error.
+                        If Not Path.GetFullPath(FileReplace.Replace("\", "/")).StartsWith(Path.GetFullPath(Application.StartupPath & "/Update/"), StringComparison.OrdinalIgnoreCase) Then Throw New IOException(NewInfo(0))
                         Dim Esiste As Boolean = File.Exists(FileReplace)
 
                         If NewInfo.Length = 1 Then

@@ -101,15 +101,14 @@ Module Startup
         ' "C:\X\".
         Variabili.DirectoryDati = IO.File.ReadAllText(Variabili.DirectoryIni & "DirUser.txt", System.Text.Encoding.ASCII).Trim
         Variabili.DirectoryDati = Variabili.DirectoryDati.Replace("USERPATH=", "").Trim
-        If Not IO.Directory.Exists(Variabili.DirectoryDati) Then
-            IO.Directory.CreateDirectory(Variabili.DirectoryDati)
-            ' DirUser.txt is reset to the default path, but DirectoryDati keeps the value just
-            ' read for this run.
-            IO.File.WriteAllText(Variabili.DirectoryIni & "DirUser.txt", "USERPATH=" & Variabili.Radice & "\MiriLia\HD4817CAL\", System.Text.Encoding.ASCII)
-        End If
-
+        ' An empty folder falls back to the default before the folder is made.
         If Variabili.DirectoryDati = "" Then
             Variabili.DirectoryDati = Variabili.Radice & "\MiriLia\HD4817CAL\"
+        End If
+        If Not IO.Directory.Exists(Variabili.DirectoryDati) Then
+            IO.Directory.CreateDirectory(Variabili.DirectoryDati)
+            ' DirUser.txt keeps the folder just made, so later runs use it too.
+            IO.File.WriteAllText(Variabili.DirectoryIni & "DirUser.txt", "USERPATH=" & Variabili.DirectoryDati, System.Text.Encoding.ASCII)
         End If
 
         ' Separators are read once from the current culture. Later culture changes are not picked

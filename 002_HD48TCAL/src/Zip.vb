@@ -9,13 +9,14 @@ Public Class Zip
 
     'Funzione principale richiamata dal frame
     Public Sub ZipFile(ByVal ZipFilePath As String, ByVal OriginalFilePath As String)
+        Dim newFile As IO.FileStream = Nothing
         Try
 
             'Istanzio il file object del file che ho passato
             Dim fileObj As New IO.FileInfo(OriginalFilePath)
 
             'Istanzio il file object dello zip che avrò alla fine e nomino
-            Dim newFile As IO.FileStream = IO.File.Create(ZipFilePath)
+            newFile = IO.File.Create(ZipFilePath)
 
             'Istanzio ed associo lo zip output stream che andrà nel file object dello ZIP finale
             Dim objZipOutputStream As New ICSharpCode.SharpZipLib.Zip.ZipOutputStream(newFile)
@@ -34,7 +35,8 @@ Public Class Zip
             objZipOutputStream.Close()
 
         Catch ex As Exception
-
+            ' A failed zip releases the zip file before the error goes on.
+            If newFile IsNot Nothing Then newFile.Close()
             Throw ex
 
         End Try
@@ -48,12 +50,13 @@ Public Class Zip
     Public Sub ZipFolder(ByVal ZipFilePath As String, ByVal OriginalFolderPath As String)
 
 
+        Dim newFile As IO.FileStream = Nothing
         Try
             'Istanzio il file object della cartella che ho passato
             Dim fileObj As New IO.DirectoryInfo(OriginalFolderPath)
 
             'Istanzio il file object dello zip che avrò alla fine e nomino
-            Dim newFile As IO.FileStream = IO.File.Create(ZipFilePath)
+            newFile = IO.File.Create(ZipFilePath)
 
             'Istanzio ed associo lo zip output stream che andrà nel file object dello ZIP finale
             Dim objZipOutputStream As New ICSharpCode.SharpZipLib.Zip.ZipOutputStream(newFile)
@@ -70,7 +73,8 @@ Public Class Zip
 
 
         Catch ex As Exception
-
+            ' A failed zip releases the zip file before the error goes on.
+            If newFile IsNot Nothing Then newFile.Close()
             Throw ex
 
 
@@ -87,6 +91,7 @@ Public Class Zip
         ' Size is the number of entries. It bounds the loop over the sequential input stream,
         ' which reads entries in archive order.
         Dim numfile As Integer = sharpzip.Size
+        sharpzip.Close()
         Dim y As Object
 
 
@@ -111,7 +116,9 @@ Public Class Zip
                 IO.Directory.CreateDirectory(filename)
                 Continue For
             End If
-            Dim objFS As IO.FileStream = IO.File.OpenWrite(filename)
+            ' An archive with no folder entries gets the file's folder here.
+            IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(filename))
+            Dim objFS As IO.FileStream = IO.File.Create(filename)
             Dim objbyte As Byte
             ' Copies exactly the entry's uncompressed size, one byte at a time.
             For x = 1 To ze.Size

@@ -15,6 +15,12 @@ Public Class AvvioTests
         Assert.Equal("COM1;115200", IO.File.ReadAllText(IO.Path.Combine(cartella, "LastCOM.txt")).Trim)
         Assert.Equal("Tools", StringaTesto(14))
 
+        ' A DirUser.txt with no folder falls back to the default folder and makes it.
+        IO.File.WriteAllText(IO.Path.Combine(cartella, "DirUser.txt"), "USERPATH=")
+        Inizializzazioni()
+        Assert.Equal(Radice & "\MiriLia\HD4817CAL\", DirectoryDati)
+        Assert.True(IO.Directory.Exists(DirectoryDati))
+
         IO.File.WriteAllText(IO.Path.Combine(cartella, "Language.txt"), "ITA")
         Try
             Inizializzazioni()
@@ -44,6 +50,13 @@ Public Class AvvioTests
         CaricaLabel()
         Assert.Equal("eng", Language)
         Assert.Equal("Strumenti", StringaTesto(14))
+
+        ' BRA sets the update and download texts and the model choices too.
+        Language = "BRA"
+        CaricaLabel()
+        Assert.Equal("New version of ", StringaTesto(1114))
+        Assert.Equal("Downloaded ", StringaTesto(1209))
+        Assert.Equal("HD48... ANALOG", StringaTesto(1577))
 
         Language = "ENG"
         CaricaLabel()
@@ -87,8 +100,19 @@ Public Class AvvioTests
         Assert.InRange(AvviaProgramma("http://127.0.0.1:9/", False), 700, 2000)
         Assert.False(IO.File.Exists(registro))
 
-        ' A newer version asks, downloads, unzips and hands its arguments to the updater.
-        Assert.InRange(AvviaProgramma(AvviaStub("update-server.sh", "9.9.9.9", "8765"), True), 100, 500)
+        ' A newer version asks, downloads, unzips and hands its arguments to the updater. The
+        ' archive is over 21 MB, where the percent of the bytes received passes Integer, and
+        ' holds a file in a folder that has no folder entry.
+        Dim url As String = AvviaStub("update-server.sh", "9.9.9.9", "8765")
+        Dim dati As String = IO.Path.GetTempFileName()
+        IO.File.WriteAllBytes(dati, New Byte(22000000) {})
+        Using archivio As New ZipFile(IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../stubs/bin/update/Update.zip")))
+            archivio.BeginUpdate()
+            archivio.Add(New StaticDiskDataSource(dati), "Dati/Dati.bin", CompressionMethod.Stored)
+            archivio.CommitUpdate()
+        End Using
+        IO.File.Delete(dati)
+        Assert.InRange(AvviaProgramma(url, True), 100, 500)
         Assert.Contains(vbTab & "U ENG", IO.File.ReadAllText(registro))
     End Sub
 

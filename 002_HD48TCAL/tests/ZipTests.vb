@@ -16,6 +16,8 @@ Public Class ZipTests
         Dim uscita As String = IO.Path.Combine(cartella, "out")
         IO.Directory.CreateDirectory(uscita)
         z.Unzip(IO.Path.Combine(cartella, "cartella.zip"), uscita)
+        ' A longer file already there is replaced whole.
+        IO.File.WriteAllText(IO.Path.Combine(uscita, "c.txt"), "vecchio contenuto")
         z.Unzip(IO.Path.Combine(cartella, "file.zip"), uscita)
 
         Assert.Equal("prima riga" & vbCrLf & "seconda", IO.File.ReadAllText(IO.Path.Combine(uscita, "Monitor", "a.txt")))

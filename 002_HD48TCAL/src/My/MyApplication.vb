@@ -11,9 +11,8 @@ Namespace My
                 If (My.Application.CommandLineArgs.Count > 0) Then
 
                     Variabili.tipoUtilizzo = My.Application.CommandLineArgs.Item(0)
-                    ' With only one argument this index throws, and the catch resets both values
-                    ' to the defaults, so the first argument is dropped too.
-                    Variabili.lingua = My.Application.CommandLineArgs.Item(1)
+                    ' With only one argument the language keeps its default.
+                    If My.Application.CommandLineArgs.Count > 1 Then Variabili.lingua = My.Application.CommandLineArgs.Item(1)
                 Else
                     Variabili.tipoUtilizzo = "U"
                     Variabili.lingua = "ENG"
