@@ -1170,8 +1170,8 @@ namespace HD9008
                 System.Windows.Forms.MessageBox.Show(Globals.StringaTesto[121], Globals.StringaTesto[46],
                                          System.Windows.Forms.MessageBoxButtons.OK,
                                          System.Windows.Forms.MessageBoxIcon.Warning);
-                numericUpDown16.Value = numericUpDown1.Minimum;
-                numericUpDown15.Value = numericUpDown2.Maximum;
+                numericUpDown16.Value = numericUpDown16.Minimum;
+                numericUpDown15.Value = numericUpDown15.Maximum;
 
                 return;
             }
@@ -1203,7 +1203,7 @@ namespace HD9008
 
         private void button86_Click_1(object sender, System.EventArgs e)
         {
-            numericUpDown17.Value -= numericUpDown18.Value;
+            numericUpDown17.Value = System.Math.Max(numericUpDown17.Minimum, numericUpDown17.Value - numericUpDown18.Value);
         }
 
         private void tabControl1_SelectedIndexChanged(object sender, System.EventArgs e)

@@ -173,6 +173,11 @@ namespace HD9008.Tests
             Valore(f, "numericUpDown18", 5m);
             Premi(f, "button86_Click_1");
             Assert.Equal(305419891m, Campo<NumericUpDown>(f, "numericUpDown17").Value);
+
+            // A step past zero stops at the spinner's minimum.
+            Valore(f, "numericUpDown17", 3m);
+            Premi(f, "button86_Click_1");
+            Assert.Equal(0m, Campo<NumericUpDown>(f, "numericUpDown17").Value);
         }
 
         [Fact]
