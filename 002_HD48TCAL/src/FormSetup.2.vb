@@ -250,7 +250,7 @@ Partial Public Class FormSetup
     Private Sub Panel2_Click(sender As Object, e As EventArgs) Handles Panel2.Click, Label3.Click, PictureBox1.Click
         Seleziona(4)
     End Sub
-    Private Sub OptionGSM_MouseWheel(sender As Object, e As MouseEventArgs) Handles Me.MouseWheel
+    Private Sub FormSetup_MouseWheel(sender As Object, e As MouseEventArgs) Handles Me.MouseWheel
         If e.Delta.ToString.Substring(0, 1) <> "-" Then
             ' A normal wheel notch has Delta ±120, so each notch moves 80 units. Scrolling up past
             ' the top clamps to Minimum, while scrolling down past Maximum is ignored.

@@ -51,7 +51,7 @@ Partial Public Class FormSetup
     Public WithEvents button31 As System.Windows.Forms.Button
     Public WithEvents button30 As System.Windows.Forms.Button
 
-    Private Sub OptionGSM_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub FormSetup_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
 
         ' With unsaved edits, Cancel keeps the form open, Yes sends the settings, and No falls
