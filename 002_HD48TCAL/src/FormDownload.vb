@@ -54,11 +54,11 @@ Public Class FormDownload
 
             If LocalFile.Contains(".zip") Then
 
-                zip.Unzip(LocalFile, Application.StartupPath.ToString() & "\Update")
+                zip.Unzip(LocalFile, Application.StartupPath & "\Update")
 
-                File.Copy(Application.StartupPath.ToString() & "\Update\AutoUpdateSW.exe", Application.StartupPath.ToString() & "\AutoUpdateSW.exe", True)
+                File.Copy(Application.StartupPath & "\Update\AutoUpdateSW.exe", Application.StartupPath & "\AutoUpdateSW.exe", True)
 
-                System.Diagnostics.Process.Start(Application.StartupPath.ToString() & "\AutoUpdateSW.exe", Command)
+                System.Diagnostics.Process.Start(Application.StartupPath & "\AutoUpdateSW.exe", Command)
 
                 fg_Abort = True
                 Me.Close()
@@ -249,9 +249,7 @@ Public Class FormDownload
 
         UpdateFiles = False
 
-        Dim MyName As String = System.Reflection.Assembly.GetEntryAssembly.GetName().Name
         Dim ToDelete As String = ".ToDelete"
-        Dim TempPath As String = RemotePath
         Dim objWebClient As New WebClient()
 
         Try
@@ -277,7 +275,7 @@ Public Class FormDownload
 
 
 
-            Dim UpdateData As String = objWebClient.DownloadString(TempPath & UpdateFileName) 'leggo il file update 
+            Dim UpdateData As String = objWebClient.DownloadString(RemotePath & UpdateFileName) 'leggo il file update 
             UpdateData = Replace(UpdateData, vbLf, "")
             Dim Linee() As String = Split(UpdateData, vbCr)
             UpdateData = ""
@@ -311,7 +309,7 @@ Public Class FormDownload
 
 
             '- legge il nuovo file update 
-            Dim UpdateNewData As String = objWebClient.DownloadString(TempPath & UpdateFileName) 'leggo il file update 
+            Dim UpdateNewData As String = objWebClient.DownloadString(RemotePath & UpdateFileName) 'leggo il file update 
             UpdateNewData = Replace(UpdateNewData, vbLf, "")
             Dim Linee() As String = Split(UpdateNewData, vbCr)
             UpdateNewData = ""

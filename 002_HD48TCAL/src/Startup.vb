@@ -14,11 +14,8 @@ Module Startup
 
     Function GetAppDir() As String
 
-        Dim RDir As String
-
         ' ApplicationBase is the folder the executable was loaded from, with a trailing backslash.
-        RDir = (AppDomain.CurrentDomain.SetupInformation.ApplicationBase)
-        Return RDir
+        Return AppDomain.CurrentDomain.SetupInformation.ApplicationBase
     End Function
 
     Public Sub Inizializzazioni()
@@ -94,7 +91,7 @@ Module Startup
         End If
 
         If Not IO.File.Exists(Variabili.DirectoryIni & "LastCOM.txt") Then
-            IO.File.WriteAllText(Variabili.DirectoryIni & "LastCOM.txt", "COM1;" & Variabili.HIGH_BAUDRATE.ToString & System.Environment.NewLine, System.Text.Encoding.ASCII)
+            IO.File.WriteAllText(Variabili.DirectoryIni & "LastCOM.txt", "COM1;" & Variabili.HIGH_BAUDRATE & System.Environment.NewLine, System.Text.Encoding.ASCII)
         End If
 
         ' The file holds "USERPATH=<folder>". The prefix is removed, so "USERPATH=C:\X\" gives
