@@ -92,16 +92,14 @@ Public Class Zip
         ' which reads entries in archive order.
         Dim numfile As Integer = sharpzip.Size
         sharpzip.Close()
-        Dim y As Object
 
 
         Dim objZipInputStream As New ICSharpCode.SharpZipLib.Zip.ZipInputStream(IO.File.OpenRead(Source))
-        Dim x As Object
         ' The trailing separator keeps a sibling such as "C:\outX" from passing the prefix test
         ' for "C:\out".
         Dim destRoot As String = IO.Path.GetFullPath(DestFolder & "\")
 
-        For y = 1 To numfile
+        For y As Integer = 1 To numfile
 
             ze = New ICSharpCode.SharpZipLib.Zip.ZipEntry(objZipInputStream.GetNextEntry)
             Dim filename As String = DestFolder & "\" & ze.Name
@@ -121,7 +119,7 @@ Public Class Zip
             Dim objFS As IO.FileStream = IO.File.Create(filename)
             Dim objbyte As Byte
             ' Copies exactly the entry's uncompressed size, one byte at a time.
-            For x = 1 To ze.Size
+            For x As Long = 1 To ze.Size
 
                 objbyte = CByte(objZipInputStream.ReadByte)
                 objFS.WriteByte(objbyte)
