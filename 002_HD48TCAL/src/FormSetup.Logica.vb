@@ -251,7 +251,7 @@ Partial Public Class FormSetup
         Seleziona(4)
     End Sub
     Private Sub FormSetup_MouseWheel(sender As Object, e As MouseEventArgs) Handles Me.MouseWheel
-        If e.Delta.ToString.Substring(0, 1) <> "-" Then
+        If e.Delta >= 0 Then
             ' A normal wheel notch has Delta ±120, so each notch moves 80 units. Scrolling up past
             ' the top clamps to Minimum, while scrolling down past Maximum is ignored.
             If Panel1.VerticalScroll.Value - e.Delta / 1.5 >= Panel1.VerticalScroll.Minimum And Panel1.VerticalScroll.Value - e.Delta / 1.5 <= Panel1.VerticalScroll.Maximum Then
@@ -389,8 +389,6 @@ Partial Public Class FormSetup
     End Sub
     Private Sub Set_SetupStrumento()
 
-        Dim tmp_stringa_derivato As String = ""
-
     End Sub
     ''' <summary>
     ''' This always returns True. The result is left in strConf, not returned.
@@ -440,10 +438,7 @@ Partial Public Class FormSetup
 
 
         'tabSerialModbus
-        Dim tmp_stringa_modbus_Baud As String = ComboBox22.Text
-        Dim tmp_stringa_modbus_Parita As String = ComboBox24.Text
-        Dim tmp_stringa_modbus_attesa As String = ComboBox25.Text
-        Select Case tmp_stringa_modbus_Baud
+        Select Case ComboBox22.Text
             Case Is = baud_MODBUS(0)
                 vet_cmd(4) = "0"
             Case Is = baud_MODBUS(1)
@@ -451,7 +446,7 @@ Partial Public Class FormSetup
         End Select
 
 
-        Select Case tmp_stringa_modbus_Parita
+        Select Case ComboBox24.Text
             Case parita_MODBUS(0)
                 vet_cmd(5) = "0"
             Case parita_MODBUS(1)
@@ -467,7 +462,7 @@ Partial Public Class FormSetup
         End Select
 
 
-        Select Case tmp_stringa_modbus_attesa
+        Select Case ComboBox25.Text
             Case attesa_MODBUS(0)
                 vet_cmd(6) = "0"
             Case attesa_MODBUS(1)
@@ -722,13 +717,11 @@ Partial Public Class FormSetup
     ''' </summary>
     Private Function data_ora() As String
         Dim tmp_anno As String = ""
-        Dim tmp_Slash As String = ""
-        Dim tmp_point As String = ""
         Dim data As Date = Now()
 
         tmp_anno = String.Format("{0:0000}", data.Year)
         tmp_anno = tmp_anno.Substring(2)
-        Dim dataora As String = tmp_anno & tmp_Slash & String.Format("{0:00}", data.Month) & tmp_Slash & String.Format("{0:00}", data.Day) & tmp_point & String.Format("{0:00}", data.Hour) & tmp_point & String.Format("{0:00}", data.Minute) & tmp_point & String.Format("{0:00}", data.Second)
+        Dim dataora As String = tmp_anno & String.Format("{0:00}", data.Month) & String.Format("{0:00}", data.Day) & String.Format("{0:00}", data.Hour) & String.Format("{0:00}", data.Minute) & String.Format("{0:00}", data.Second)
         Return dataora
     End Function
     Private Sub button30_Click(sender As Object, e As EventArgs) Handles button30.Click

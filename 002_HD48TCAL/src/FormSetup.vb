@@ -153,7 +153,7 @@ Partial Public Class FormSetup
         ' resized.
         Me.MinimumSize = New System.Drawing.Size(600, 450)
         Me.MaximumSize = New System.Drawing.Size(600, 450)
-        Me.Size() = New System.Drawing.Size(600, 450)
+        Me.Size = New System.Drawing.Size(600, 450)
 
         TabPage2.Text = StringaTesto(1565)
         TabPage1.Text = StringaTesto(1566)
