@@ -842,7 +842,7 @@ namespace HD9008
 
         private void numericUpDown9_KeyDown(object sender, System.Windows.Forms.KeyEventArgs e)
         {
-            if (e.KeyValue == System.Convert.ToInt16(System.Windows.Forms.Keys.Return))
+            if (e.KeyValue == (int)System.Windows.Forms.Keys.Return)
             {
                 setGFr4();
             }
@@ -866,7 +866,7 @@ namespace HD9008
 
         private void numericUpDown10_KeyDown(object sender, System.Windows.Forms.KeyEventArgs e)
         {
-            if (e.KeyValue == System.Convert.ToInt16(System.Windows.Forms.Keys.Return))
+            if (e.KeyValue == (int)System.Windows.Forms.Keys.Return)
             {
                 setGFr20();
             }
@@ -895,7 +895,7 @@ namespace HD9008
 
         private void numericUpDown7_KeyDown(object sender, System.Windows.Forms.KeyEventArgs e)
         {
-            if (e.KeyValue == System.Convert.ToInt16(System.Windows.Forms.Keys.Return))
+            if (e.KeyValue == (int)System.Windows.Forms.Keys.Return)
             {
                 GFt4();
             }
@@ -914,7 +914,7 @@ namespace HD9008
 
         private void numericUpDown8_KeyDown(object sender, System.Windows.Forms.KeyEventArgs e)
         {
-            if (e.KeyValue == System.Convert.ToInt16(System.Windows.Forms.Keys.Return))
+            if (e.KeyValue == (int)System.Windows.Forms.Keys.Return)
             {
                 GFt20();
             }
@@ -1071,8 +1071,8 @@ namespace HD9008
 
         private void toolStripMenuItem1_Click(object sender, System.EventArgs e)
         {
-            FormHelpView Form4 = new FormHelpView();
-            Form4.Show();
+            FormHelpView help = new FormHelpView();
+            help.Show();
         }
 
         private void button86_Click(object sender, System.EventArgs e)
