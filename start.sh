@@ -5,8 +5,8 @@ set -euo pipefail
 cd "$(dirname "$0")"
 prog="$1"; shift
 case "$prog" in
-  HD48TCAL) port=$(bash stubs/transmitter.sh HD48S17___ hd48); dir=002_HD48TCAL/src ;;
-  HD9008) port=$(bash stubs/transmitter.sh HD48_17_TL hd9008); dir=001_HD9008/src ;;
+  HD48TCAL) port=$(bash stubs/transmitter.sh HD48S17___ hd48); dir=HD48TCAL/src ;;
+  HD9008) port=$(bash stubs/transmitter.sh HD48_17_TL hd9008); dir=HD9008/src ;;
   *) echo "usage: bash start.sh HD48TCAL [U|A] [lang] | HD9008 [lang]" >&2; exit 2 ;;
 esac
 dotnet build "$dir" -nologo -v q
