@@ -6,7 +6,7 @@
 // stdout: each received line as it came (without the CR), one per line, flushed.
 // stderr: a start banner and "LINE -> ANSWER" for each line.
 //
-// Protocol (shared/design.md): ASCII, 115200 8N1. A command is one line ending in CR (a LF is
+// Protocol: ASCII, 115200 8N1. A command is one line ending in CR (a LF is
 // ignored); every command gets one line ending in CR: OK, ERR (unknown or malformed), or data.
 //   GI                  -> the 10-character model code
 //   G0                  -> model;SN;FW version;FW date;factory cal date;user cal date;C|F;
